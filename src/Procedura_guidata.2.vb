@@ -4,7 +4,7 @@ Imports System.Threading
 Partial Public Class Procedura_guidata
     Inherits System.Windows.Forms.Form
 
-    Private Sub btnLoadFile_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnLoadFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLoadFile.Click
         Try
             Dim openFileDialog1 As New OpenFileDialog
 
@@ -113,7 +113,7 @@ Partial Public Class Procedura_guidata
     End Sub
 
 
-    Private Sub btnTestCfg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnTestCfg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTestCfg.Click
         stato = 10
         nuovaTab()
         btnAvanti.Enabled = False
@@ -199,7 +199,7 @@ Partial Public Class Procedura_guidata
 
 
             wreply = {0}
-            wreply(0) = ComboBoxCNFIN.SelectedIndex + &H100
+            wreply(0) = (ComboBoxCNFIN.SelectedIndex + 1) * &H100
             wreply(0) = wreply(0) + ComboBoxTFILTRO.SelectedIndex
             If mRtu.Write_Single_Register(65, wreply(0)).Length = 0 Then
                 sendModbusError(Nothing, sh)
@@ -386,7 +386,7 @@ Partial Public Class Procedura_guidata
         End If
     End Sub
 
-    Private Sub btnLoadStrum_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnLoadStrum_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLoadStrum.Click
         btnLoadFile.Enabled = False
         btnLoadStrum.Enabled = False
         pBar2.Value = 0
@@ -443,7 +443,7 @@ Partial Public Class Procedura_guidata
             baud = baud.Substring(0, baud.IndexOf(" "))
             If cmbModbusParity.SelectedIndex = 0 Then
                 parit = System.IO.Ports.Parity.None
-            ElseIf cmbModbusParity.SelectedIndex = 1 Then
+            ElseIf cmbModbusParity.SelectedIndex = 2 Then
                 parit = System.IO.Ports.Parity.Even
             Else
                 parit = System.IO.Ports.Parity.Odd
@@ -502,7 +502,7 @@ Partial Public Class Procedura_guidata
             End If
 
             If (reply(2) And 8) <> 0 Then
-                If (reply(2) And 32) <> 0 Then
+                If (reply(2) And 16) <> 0 Then
                     ComboBoxNewParity.SelectedIndex = 2
                 Else
                     ComboBoxNewParity.SelectedIndex = 1
@@ -597,7 +597,7 @@ Partial Public Class Procedura_guidata
         visualizzaMsgErrore(My.Resources.Resources.ReadErr, ex)
     End Sub
 
-    Private Sub btnSendStrum_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnSendStrum_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSendStrum.Click
         Dim rb As Boolean
 
         ' In offline mode the instrument is searched for first. If it is not found, the wizard
@@ -640,7 +640,7 @@ Partial Public Class Procedura_guidata
     ''' <summary>
     ''' stato3 is called after stato is set to 3 and before nuovaTab.
     ''' </summary>
-    Private Sub btnChangeCfg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnChangeCfg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnChangeCfg.Click
         'il Timer3 va in stato 3 per modificare i dati
         stato = 3
         stato3()

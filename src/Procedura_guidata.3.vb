@@ -49,6 +49,12 @@ Partial Public Class Procedura_guidata
     Dim ra_tent As Integer = 0
     Dim ra_newAddr As Boolean = True
     Dim offline As Boolean = False
+    Dim ricautComs() As String = New String() {}
+    Dim ricautIndCom As Integer = 0
+    Dim ricautAddr As Integer = 0
+    Dim ricautBaud As Integer = 0
+    Dim ricautParity As Integer = 0
+    Dim fw As Integer = 0
 
     'Richiesto da Progettazione Windows Form
     Private components As System.ComponentModel.IContainer
@@ -206,7 +212,7 @@ Partial Public Class Procedura_guidata
         Me.UpdateStyles()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         wkdir = clsINI.INI_LEGGI(inifile, sezGenerale, keyWkDir, "")
         Dim dlg As New FolderBrowserDialog()
         dlg.Description = My.Resources.WorkDir
@@ -348,29 +354,29 @@ Partial Public Class Procedura_guidata
         Timer2_action()
     End Sub
 
-    Private Sub btnModCfg_Click(sender As Object, e As EventArgs)
+    Private Sub btnModCfg_Click(sender As Object, e As EventArgs) Handles btnModCfg.Click
         stato = 8
         btnAvanti.Enabled = False
         btnIndietro.Enabled = True
         nuovaTab()
     End Sub
 
-    Private Sub ButtonTornaMenuCfg_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonTornaMenuCfg_Click(sender As Object, e As EventArgs) Handles ButtonTornaMenuCfg.Click
         stato = 7
         btnAvanti.Enabled = False
         btnIndietro.Enabled = True
         nuovaTab()
     End Sub
 
-    Private Sub LinguaToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub LinguaToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles LinguaToolStripMenuItem1.Click
         cambiaLingua(True)
     End Sub
 
-    Private Sub ControllaAggiornamentoToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub ControllaAggiornamentoToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ControllaAggiornamentoToolStripMenuItem1.Click
         checkVersione()
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
     End Sub
 
@@ -406,7 +412,7 @@ Partial Public Class Procedura_guidata
         pBarMult.Value = 0
         pBarMult.Visible = False
         If Not esito Then
-            stato = 2
+            stato = 11
             txtStato.Text = My.Resources.StNonConnesso
             nuovaTab()
             btnIndietro.Enabled = True
@@ -500,7 +506,7 @@ Partial Public Class Procedura_guidata
     ''' <summary>
     ''' Polling is paused during the writes and restarted afterwards.
     ''' </summary>
-    Private Sub ButtonInviaModeTest_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonInviaModeTest_Click(sender As Object, e As EventArgs) Handles ButtonInviaModeTest.Click
         Timer4.Stop()
         Dim vals() As Integer = New Integer() {}
         Dim b() As Byte = New Byte() {}
@@ -521,7 +527,7 @@ Partial Public Class Procedura_guidata
         Timer4.Start()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Timer4.Stop()
         Dim vals() As Integer = New Integer() {}
         Dim b() As Byte = New Byte() {}
@@ -536,7 +542,7 @@ Partial Public Class Procedura_guidata
         mRtu.Write_Multiple_Register(11, 4, vals)
         Timer4.Start()
     End Sub
-    Private Sub ComboBoxCNFIN_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ComboBoxCNFIN_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBoxCNFIN.SelectedIndexChanged
         stato3()
     End Sub
 
@@ -594,7 +600,7 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
-    Private Sub HelpToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub HelpToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles HelpToolStripMenuItem1.Click
         showHelp()
     End Sub
 

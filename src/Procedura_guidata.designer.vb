@@ -15,6 +15,7 @@ Partial Class Procedura_guidata
         Me.Timer4 = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LinguaToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.InformazioniToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -557,9 +558,14 @@ Partial Class Procedura_guidata
         '
         'FileToolStripMenuItem1
         '
-        Me.FileToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem1.Name = "FileToolStripMenuItem1"
         resources.ApplyResources(Me.FileToolStripMenuItem1, "FileToolStripMenuItem1")
+        '
+        'ToolStripMenuItem1
+        '
+        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
+        resources.ApplyResources(Me.ToolStripMenuItem1, "ToolStripMenuItem1")
         '
         'ExitToolStripMenuItem
         '
@@ -3738,4 +3744,159 @@ Partial Class Procedura_guidata
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents btnChangeCfg As System.Windows.Forms.Button
+    Friend WithEvents btnLoadFile As System.Windows.Forms.Button
+    Friend WithEvents btnLoadStrum As System.Windows.Forms.Button
+    Friend WithEvents btnModCfg As System.Windows.Forms.Button
+    Friend WithEvents btnNuovaCfg As System.Windows.Forms.Button
+    Friend WithEvents btnSaveCfgFile As System.Windows.Forms.Button
+    Friend WithEvents btnSendStrum As System.Windows.Forms.Button
+    Friend WithEvents btnTestCfg As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInviaModeTest As System.Windows.Forms.Button
+    Friend WithEvents ButtonTornaMenuCfg As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxBurnout As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxDelayModbus As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxNewBaud As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxPIDMode As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxRadice As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTipoRegolazione As System.Windows.Forms.ComboBox
+    Friend WithEvents ControllaAggiornamentoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DratefenGroupBox11 As EasyZPID.DratefenGroupBox
+    Friend WithEvents DratefenGroupBox12 As EasyZPID.DratefenGroupBox
+    Friend WithEvents DratefenGroupBox2 As EasyZPID.DratefenGroupBox
+    Friend WithEvents DratefenGroupBox4 As EasyZPID.DratefenGroupBox
+    Friend WithEvents DratefenGroupBox5 As EasyZPID.DratefenGroupBox
+    Friend WithEvents DratefenGroupBox6 As EasyZPID.DratefenGroupBox
+    Friend WithEvents DratefenGroupBoxProtocol As EasyZPID.DratefenGroupBox
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InformazioniToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label150 As System.Windows.Forms.Label
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents Label153 As System.Windows.Forms.Label
+    Friend WithEvents Label154 As System.Windows.Forms.Label
+    Friend WithEvents Label155 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents Label175 As System.Windows.Forms.Label
+    Friend WithEvents Label176 As System.Windows.Forms.Label
+    Friend WithEvents Label177 As System.Windows.Forms.Label
+    Friend WithEvents Label178 As System.Windows.Forms.Label
+    Friend WithEvents Label179 As System.Windows.Forms.Label
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents Label181 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents LinguaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NumericUpDown16 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown17 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown18 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown19 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownDerTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownFSCALA As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownFSCAM As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownGain As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownIntTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownISCALA As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownManReset As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownOUTHLIM As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownOUTLLIM As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownOutput As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownSetpoint As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pBar2 As System.Windows.Forms.ProgressBar
+    Friend WithEvents pBar3 As System.Windows.Forms.ProgressBar
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxBaudClona As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPage1 As EasyZPID.DratefenTabPage
+    Friend WithEvents TabPage2 As EasyZPID.DratefenTabPage
+    Friend WithEvents TabPage26 As EasyZPID.DratefenTabPage
+    Friend WithEvents TabPage27 As EasyZPID.DratefenTabPage
+    Friend WithEvents TabPage28 As EasyZPID.DratefenTabPage
+    Friend WithEvents TabPage29 As EasyZPID.DratefenTabPage
+    Friend WithEvents TabPage3 As EasyZPID.DratefenTabPage
+    Friend WithEvents TabPage31 As EasyZPID.DratefenTabPage
+    Friend WithEvents TabPage33 As EasyZPID.DratefenTabPage
+    Friend WithEvents TabPage4 As EasyZPID.DratefenTabPage
+    Friend WithEvents TabPage5 As EasyZPID.DratefenTabPage
+    Friend WithEvents TabPage6 As EasyZPID.DratefenTabPage
+    Friend WithEvents TabPage7 As EasyZPID.DratefenTabPage
+    Friend WithEvents TabPage8 As EasyZPID.DratefenTabPage
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -240,7 +240,7 @@ Partial Public Class Procedura_guidata
 
     ''' <summary>
     ''' Probes each port at 2400 baud, no parity, address 1, and stops at the first one that
-    ''' answers, which checkConnected leaves open. It returns False on every path.
+    ''' answers, which checkConnected leaves open. It returns True when a port answers.
     ''' </summary>
     Private Function ricercaOffline() As Boolean
         Dim ports As String() = New String() {}
@@ -258,9 +258,9 @@ Partial Public Class Procedura_guidata
 
             For i As Integer = 0 To ports.Length - 1
                 If checkConnected(ports(i), 2400, 0, 1) Then
+                    cmbModbusCom.SelectedIndex = i
                     txtStato.Text = My.Resources.StNonConnesso
-                    ricercaOffline = False
-                    Exit Function
+                    Return True
                 End If
             Next
 
@@ -508,7 +508,7 @@ Partial Public Class Procedura_guidata
             btnTestCfg.Enabled = False
             btnLoadStrum.Enabled = False
             btnSendStrum.Enabled = True ' possibilita di salvare la config su file
-            Btn_InviaCfg.Enabled = False
+            Btn_InviaCfg.Enabled = True ' cerca lo strumento prima di inviare (Btn_InviaCfg_Click)
         Else
             Btn_InviaCfg.Enabled = True
             btnTestCfg.Enabled = True
@@ -619,7 +619,7 @@ Partial Public Class Procedura_guidata
     ''' <summary>
     ''' Defaults are loaded before nuovaTab, so the page appears already filled in.
     ''' </summary>
-    Private Sub btnNuovaCfg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnNuovaCfg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNuovaCfg.Click
         stato = 3
         stato3()
         btnIndietro.Enabled = True
@@ -632,7 +632,7 @@ Partial Public Class Procedura_guidata
     End Sub
 
     ' SALVA CONFIGURAZIONE NEL FILE
-    Private Sub btnSaveCfgFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSaveCfgFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveCfgFile.Click
 
         Try
             Dim f As New SaveFileDialog
