@@ -57,6 +57,8 @@ Public Class FileTest
             Assert.Equal("TabPage29", Pagina(f).Name)
             Assert.Equal(2, f.ComboBoxCNFIN.SelectedIndex)
             Assert.Equal(7.5D, f.NumericUpDownGain.Value)
+            f.btnChangeCfg.PerformClick()
+            Assert.Equal("TabPage2", Pagina(f).Name)
         Finally
             Chiudi(f)
             IO.Directory.Delete(cartella, True)
