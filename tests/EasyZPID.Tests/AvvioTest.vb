@@ -35,4 +35,17 @@ Public Class AvvioTest
         Assert.False(indietro)
         Assert.True(avanti)
     End Sub
+
+    ' EasySetupInit lascia nel menu solo File, con Cartella di lavoro ed Esci.
+    <Fact>
+    Public Sub EasySetupInitLasciaSoloIlMenuFile()
+        Dim f As EasyZPID.Procedura_guidata = Apri()
+        Try
+            f.EasySetupInit()
+            Assert.Equal({"FileToolStripMenuItem1"}, f.MenuStrip1.Items.Cast(Of ToolStripItem)().Select(Function(v) v.Name).ToArray())
+            Assert.Equal({"ToolStripMenuItem1", "ExitToolStripMenuItem"}, f.FileToolStripMenuItem1.DropDownItems.Cast(Of ToolStripItem)().Select(Function(v) v.Name).ToArray())
+        Finally
+            Chiudi(f)
+        End Try
+    End Sub
 End Class
