@@ -268,9 +268,10 @@ Partial Public Class Procedura_guidata
     Private Sub checkVersione()
         Dim ver_agg As Version = Nothing
         Dim url As String = ""
+        Dim xml As System.Xml.XmlTextReader = Nothing
         Try
             Dim updateUrl As String = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
-            Dim xml As System.Xml.XmlTextReader = New System.Xml.XmlTextReader(updateUrl)
+            xml = New System.Xml.XmlTextReader(updateUrl)
             xml.DtdProcessing = Xml.DtdProcessing.Ignore
             xml.MoveToContent()
             Dim currentName As String = ""
@@ -310,6 +311,8 @@ Partial Public Class Procedura_guidata
             End If
         Catch ex As Exception
             visualizzaMsgErrore(My.Resources.Aggiornamento, ex)
+        Finally
+            If xml IsNot Nothing Then xml.Close()
         End Try
     End Sub
 

@@ -379,7 +379,7 @@ Partial Public Class Procedura_guidata
 
     ''' <summary>
     ''' A slower probe (3 tries, timeout 800) that also stores the low byte in fw. A reply of any
-    ''' length other than 1 falls through and returns the default False.
+    ''' length other than 1 closes the port and returns the default False.
     ''' </summary>
     Private Function check_fw_rel(ByVal com As String, ByVal baud As Integer, _
                                        ByVal p As Integer, ByVal addr As Integer) As Boolean
@@ -421,6 +421,7 @@ Partial Public Class Procedura_guidata
                 mCom.Serial_Close()
                 Return True
             End If
+            mCom.Serial_Close()
         Catch ex As Exception
             If mCom.Serial_isOpen Then mCom.Serial_Close()
             Return False
