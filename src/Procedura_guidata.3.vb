@@ -11,7 +11,6 @@ Partial Public Class Procedura_guidata
     Dim stato As Integer = 0
     Dim sezMain As String = "CONFIGURATION"
 
-
     Dim KeyCNFIN As String = "INPUT TYPE"
     Dim KeyFilter As String = "FILTER"
     Dim KeyRadice As String = "RADIX"
@@ -55,37 +54,6 @@ Partial Public Class Procedura_guidata
     Dim ricautBaud As Integer = 0
     Dim ricautParity As Integer = 0
     Dim fw As Integer = 0
-
-    'Richiesto da Progettazione Windows Form
-    Private components As System.ComponentModel.IContainer
-
-    Friend WithEvents FileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NumericUpDownModbusNewAddr As System.Windows.Forms.NumericUpDown
-    Friend WithEvents cmbModbusCom As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbModbusParity As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbModbusBaud As System.Windows.Forms.ComboBox
-    Friend WithEvents numModbusAddr As System.Windows.Forms.NumericUpDown
-    Friend WithEvents PictureBoxBurnoutSensore As PictureBox
-    Friend WithEvents ComboBoxCNFIN As ComboBox
-    Friend WithEvents TabPage10 As New DratefenTabPage
-    Friend WithEvents DratefenGroupBoxScale As DratefenGroupBox
-    Friend WithEvents TextBoxUnitaMisuraFineScala As TextBox
-    Friend WithEvents TextBoxUnitaMisuraInizioScala As TextBox
-    Friend WithEvents DratefenGroupBoxRTD As DratefenGroupBox
-    Friend WithEvents ComboBoxCollegamentoRTD As ComboBox
-    Friend WithEvents DratefenGroupBoxSensoreTemperatura As DratefenGroupBox
-    Friend WithEvents NumericUpDownDerivativoTest As NumericUpDown
-    Friend WithEvents NumericUpDownIntegraleTest As NumericUpDown
-    Friend WithEvents NumericUpDownProporzionaleTest As NumericUpDown
-    Friend WithEvents PictureBoxInputClona As PictureBox
-    Friend WithEvents PictureBoxInputUnderflow As PictureBox
-    Friend WithEvents TextBoxOutput As TextBox
-    Friend WithEvents TextBoxVallin As TextBox
-    Friend WithEvents TextBoxValut As TextBox
-    Friend WithEvents NumericUpDownSetpointTest As NumericUpDown
-    Friend WithEvents ComboBoxPIDModeTest As ComboBox
-    Friend WithEvents NumericUpDownManualOutputTest As NumericUpDown
-    Friend WithEvents DratefenGroupBoxRadice As DratefenGroupBox
 
     ''' <summary>
     ''' Polls the device on each tick: it opens the port with the chosen settings, checks the link,
@@ -549,7 +517,6 @@ Partial Public Class Procedura_guidata
         stato3()
     End Sub
 
-
     Private Sub stato6()
         ' Only input index 2 (uA) shows the input DIP switch in the on position, on both the
         ' single-send and clone pages.
@@ -605,14 +572,5 @@ Partial Public Class Procedura_guidata
 
     Private Sub HelpToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles HelpToolStripMenuItem1.Click
         showHelp()
-    End Sub
-
-    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        If disposing AndAlso components IsNot Nothing Then
-            components.Dispose()
-        End If
-        MyBase.Dispose(disposing)
     End Sub
 End Class
