@@ -141,7 +141,7 @@ Partial Public Class Procedura_guidata
     ''' answered. sh = False suppresses both the success and the error message, for callers that
     ''' report on their own.
     ''' </summary>
-    Public Function sendModbus(ByRef pBar1 As ProgressBar, Optional ByVal sh As Boolean = True) As Boolean
+    Public Function sendModbus(ByRef pBar As ProgressBar, Optional ByVal sh As Boolean = True) As Boolean
         Try
             'comunica con lo strumento via Modus
             Dim baud As String
@@ -195,7 +195,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 8
+            pBar.Value = 8
 
 
             wreply = {0}
@@ -205,7 +205,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 16
+            pBar.Value = 16
 
             wreply = {0, 0, 0, 0, 0}
             ' Scale values may be negative. They go out as 16-bit words and come back through
@@ -232,7 +232,7 @@ Partial Public Class Procedura_guidata
                 Return False
             End If
 
-            pBar1.Value = 24
+            pBar.Value = 24
 
             wreply = {0}
             ' The timeout is stored in tenths, so 2.5 gives 25. The implicit Decimal to Integer
@@ -244,7 +244,7 @@ Partial Public Class Procedura_guidata
             End If
 
 
-            pBar1.Value = 32
+            pBar.Value = 32
 
             wreply = {0}
             ' Bit field read back from register 10. Bits 256 to 16384 each hold one two-way
@@ -268,7 +268,7 @@ Partial Public Class Procedura_guidata
                 Return False
             End If
 
-            pBar1.Value = 40
+            pBar.Value = 40
 
             wreply = {0}
             ' Fixed-point scaling shared with receiveModbus. Setpoint, manual reset, output limits
@@ -318,12 +318,12 @@ Partial Public Class Procedura_guidata
             End If
 
             ' Register 21 is written only after every configuration register above has answered.
-            pBar1.Value = 90
+            pBar.Value = 90
             ' Bit of Writing cfg = 0x0001
             mRtu.Write_Single_Register(21, 1)
 
 
-            pBar1.Value = 100
+            pBar.Value = 100
             'comunica con lo strumento via Modbus
             mCom.Serial_Close()
             If (sh) Then

@@ -61,13 +61,13 @@ Partial Public Class Procedura_guidata
     ''' the port closed and the previous readings left on screen.
     ''' </summary>
     Private Sub Timer4_Tick(sender As Object, e As EventArgs) Handles Timer4.Tick
-        Dim tpar As String
+        Dim baud As String
         Dim par As IO.Ports.Parity
         Try
             ' Baud items are expected to start with the number followed by a space. An item with
             ' no space makes IndexOf return -1, Substring throws, and the tick is abandoned.
-            tpar = cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex)
-            tpar = tpar.Substring(0, tpar.IndexOf(" "))
+            baud = cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex)
+            baud = baud.Substring(0, baud.IndexOf(" "))
             ' Parity index 0 is None and index 2 is Even. Index 1, or any other index, falls
             ' through to Odd.
             If cmbModbusParity.SelectedIndex = 0 Then
@@ -77,14 +77,14 @@ Partial Public Class Procedura_guidata
             Else
                 par = IO.Ports.Parity.Odd
             End If
-            mCom.Serial_Open(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), tpar, par, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
+            mCom.Serial_Open(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), baud, par, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
             mRtu.Address = numModbusAddr.Value
             mRtu.Timeout = 1000
             ' When the device does not answer, polling stops and the wizard returns to state 1
             ' with both navigation buttons disabled.
-            If Not checkConnected(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), tpar, par, numModbusAddr.Value) Then
+            If Not checkConnected(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), baud, par, numModbusAddr.Value) Then
                 Timer4.Stop()
                 visualizzaMsg(My.Resources.CambioParModbus)
                 txtStato.Text = My.Resources.StNonConnesso
@@ -208,7 +208,7 @@ Partial Public Class Procedura_guidata
     ''' All three timers are stopped, so no polling or search keeps running after the wizard returns
     ''' to state 1.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles ButtonHome.Click
+    Private Sub ButtonHome_Click(sender As Object, e As EventArgs) Handles ButtonHome.Click
         Timer4.Stop()
         Timer3.Stop()
         Timer2.Stop()
@@ -308,14 +308,14 @@ Partial Public Class Procedura_guidata
     Private Sub Timer2_action()
         Try
             Dim saveIndx As Integer = cmbModbusCom.SelectedIndex
-            Dim pp() As String = mCom.Get_Serial
-            Array.Sort(pp)
-            Array.Reverse(pp)
+            Dim ports() As String = mCom.Get_Serial
+            Array.Sort(ports)
+            Array.Reverse(ports)
             cmbModbusCom.Items.Clear()
-            For i = 0 To pp.Length - 1
-                cmbModbusCom.Items.Add(pp(i))
+            For i = 0 To ports.Length - 1
+                cmbModbusCom.Items.Add(ports(i))
             Next
-            If pp.Length > 0 Then
+            If ports.Length > 0 Then
                 cmbModbusCom.SelectedIndex = saveIndx
             End If
         Catch ex As Exception

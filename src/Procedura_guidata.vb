@@ -535,8 +535,8 @@ Partial Public Class Procedura_guidata
         Dim ra_index_s As String = ra_s.Substring(0, ra_s.IndexOf(","))
         Dim ra_index_value As Integer = Integer.Parse(ra_index_s)
         ra_s = ra_s.Substring(ra_s.IndexOf(",") + 1)
-        ra_index_s = CStr(cmbModbusBaud.Items(Integer.Parse(ra_index_s)))
-        ra_index_s = ra_index_s.Substring(0, ra_index_s.IndexOf(" "))
+        Dim ra_baud_s As String = CStr(cmbModbusBaud.Items(ra_index_value))
+        ra_baud_s = ra_baud_s.Substring(0, ra_baud_s.IndexOf(" "))
         Dim ra_parity_s As String = ra_s.Substring(0, ra_s.IndexOf(","))
         ra_s = ra_s.Substring(ra_s.IndexOf(",") + 1)
         Dim ra_addrMin As String = ra_s.Substring(0, ra_s.IndexOf("-"))
@@ -552,8 +552,8 @@ Partial Public Class Procedura_guidata
 
         ' The parity code goes to checkConnected (0 None, 2 Even, anything else Odd) and also to
         ' cmbModbusParity.SelectedIndex, so entry codes must follow the combo's item order.
-        If checkConnected(ricautComs(ricautIndCom), CInt(ra_index_s), CInt(ra_parity_s), ra_addr) Then
-            If check_fw_rel(ricautComs(ricautIndCom), CInt(ra_index_s), CInt(ra_parity_s), ra_addr) Then
+        If checkConnected(ricautComs(ricautIndCom), CInt(ra_baud_s), CInt(ra_parity_s), ra_addr) Then
+            If check_fw_rel(ricautComs(ricautIndCom), CInt(ra_baud_s), CInt(ra_parity_s), ra_addr) Then
 
                 Timer2.Stop()
 
@@ -570,7 +570,7 @@ Partial Public Class Procedura_guidata
                 nuovaTab()
 
                 visualizzaMsg(My.Resources.ConnessoaZ + " : " + cmbModbusCom.SelectedItem + " Addr : " + _
-                              String.Format("{0}", numModbusAddr.Value) + " Baud : " + ra_index_s + " Parity : " + cmbModbusParity.SelectedItem)
+                              String.Format("{0}", numModbusAddr.Value) + " Baud : " + ra_baud_s + " Parity : " + cmbModbusParity.SelectedItem)
                 showStatoConnesso()
 
             Else
