@@ -1,5 +1,4 @@
 Imports System.IO.Ports
-Imports System.Threading
 
 Partial Public Class Procedura_guidata
     Inherits System.Windows.Forms.Form
@@ -11,7 +10,7 @@ Partial Public Class Procedura_guidata
             'Imposta le proprietà della finestra di dialogo
             openFileDialog1.CheckFileExists = True
             openFileDialog1.Multiselect = False
-            openFileDialog1.Title = My.Resources.Resources.SelLoadFile
+            openFileDialog1.Title = My.Resources.SelLoadFile
             openFileDialog1.InitialDirectory = wkdir
             openFileDialog1.Filter = "(*.zpid) | *.zpid"
 
@@ -62,7 +61,7 @@ Partial Public Class Procedura_guidata
                 btnAvanti.Enabled = False
             End If
         Catch ex As Exception
-            visualizzaMsgErrore(My.Resources.Resources.ErrLoadFile, ex)
+            visualizzaMsgErrore(My.Resources.ErrLoadFile, ex)
         End Try
 
     End Sub
@@ -107,7 +106,7 @@ Partial Public Class Procedura_guidata
             decodeCmb(ComboBoxTimeoutAction, INI_LEGGI(filename, section, KeyTimeoutAction, ""))
 
         Catch ex As Exception
-            visualizzaMsgErrore(My.Resources.Resources.ErrLoadFileDef, ex)
+            visualizzaMsgErrore(My.Resources.ErrLoadFileDef, ex)
         End Try
 
     End Sub
@@ -143,7 +142,7 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Public Function sendModbus(ByRef pBar As ProgressBar, Optional ByVal sh As Boolean = True) As Boolean
         Try
-            'comunica con lo strumento via Modus
+            'comunica con lo strumento via Modbus
             Dim baud As String
             Dim parit As System.IO.Ports.Parity
 
@@ -172,18 +171,7 @@ Partial Public Class Procedura_guidata
             mRtu.Address = numModbusAddr.Value
             mRtu.Timeout = 1000
 
-            Dim wreply3() As Integer = {}
-            Dim breply3() As Byte = {} 'dimensiona variabili per ricezione
-
-
-
-
-
-
-
-            Dim wreply() As Integer = {}
-
-            wreply = {0}
+            Dim wreply() As Integer = {0}
             'Indirizzo modbus
             wreply(0) = NumericUpDownModbusNewAddr.Value
             wreply(0) = wreply(0) + ComboBoxNewBaud.SelectedIndex * 256
@@ -198,7 +186,6 @@ Partial Public Class Procedura_guidata
             pBar.Value = 8
 
 
-            wreply = {0}
             wreply(0) = (ComboBoxCNFIN.SelectedIndex + 1) * &H100
             wreply(0) = wreply(0) + ComboBoxTFILTRO.SelectedIndex
             If mRtu.Write_Single_Register(65, wreply(0)).Length = 0 Then
@@ -207,7 +194,6 @@ Partial Public Class Procedura_guidata
             End If
             pBar.Value = 16
 
-            wreply = {0, 0, 0, 0, 0}
             ' Scale values may be negative. They go out as 16-bit words and come back through
             ' getint.
             wreply(0) = Int32_To_UnsignedShort(NumericUpDownFSCAM.Value)
@@ -234,7 +220,6 @@ Partial Public Class Procedura_guidata
 
             pBar.Value = 24
 
-            wreply = {0}
             ' The timeout is stored in tenths, so 2.5 gives 25. The implicit Decimal to Integer
             ' conversion rounds to even, so 2.45 gives 24, not 25.
             wreply(0) = NumericUpDownTimeout.Value * 10
@@ -246,7 +231,6 @@ Partial Public Class Procedura_guidata
 
             pBar.Value = 32
 
-            wreply = {0}
             ' Bit field read back from register 10. Bits 256 to 16384 each hold one two-way
             ' option, in the same order receiveModbus tests them.
             wreply(0) = ComboBoxDelayModbus.SelectedIndex * 4
@@ -270,7 +254,6 @@ Partial Public Class Procedura_guidata
 
             pBar.Value = 40
 
-            wreply = {0}
             ' Fixed-point scaling shared with receiveModbus. Setpoint, manual reset, output limits
             ' and initial output are in hundredths (12.34 gives 1234), gain and derivative time
             ' are in tenths, and integral time is unscaled. A change on one side must be made on
@@ -327,7 +310,7 @@ Partial Public Class Procedura_guidata
             'comunica con lo strumento via Modbus
             mCom.Serial_Close()
             If (sh) Then
-                visualizzaMsg(My.Resources.Resources.SendOk)
+                visualizzaMsg(My.Resources.SendOk)
             End If
             Return True
         Catch ex As Exception
@@ -382,7 +365,7 @@ Partial Public Class Procedura_guidata
             mCom.Serial_Close()
         End If
         If (sh) Then
-            visualizzaMsgErrore(My.Resources.Resources.SendErr, ex)
+            visualizzaMsgErrore(My.Resources.SendErr, ex)
         End If
     End Sub
 
@@ -402,7 +385,7 @@ Partial Public Class Procedura_guidata
             btnAvanti.Enabled = False
         Else
             stato = 1
-            txtStato.Text = My.Resources.Resources.StNonConnesso
+            txtStato.Text = My.Resources.StNonConnesso
             nuovaTab()
             btnIndietro.Enabled = True
             btnAvanti.Enabled = False
@@ -460,7 +443,6 @@ Partial Public Class Procedura_guidata
             Dim reply() As Integer = {}
 
             pBar2.Value = 10
-            reply = {0, 0, 0, 0, 0, 0, 0}
             ' Lettura valori analogici
             reply = mRtu.Read_Holding_Registers(1, 5)
             If (reply.Length = 0) Then
@@ -480,7 +462,6 @@ Partial Public Class Procedura_guidata
             NumericUpDownFSCALA.Value = getint(reply(3))
             NumericUpDownISCALA.Value = getint(reply(4))
 
-            reply = {0, 0, 0, 0, 0, 0, 0, 0}
             reply = mRtu.Read_Holding_Registers(8, 6)
             If (reply.Length = 0) Then
                 rcvModbusError(Nothing)
@@ -563,7 +544,6 @@ Partial Public Class Procedura_guidata
 
             NumericUpDownIntTime.Value = reply(5)
 
-            reply = {0, 0, 0, 0, 0, 0, 0}
             reply = mRtu.Read_Holding_Registers(14, 5)
             If (reply.Length = 0) Then
                 rcvModbusError(Nothing)
@@ -581,7 +561,7 @@ Partial Public Class Procedura_guidata
 
             'comunica con lo strumento via Modbus
             mCom.Serial_Close()
-            visualizzaMsg(My.Resources.Resources.ReadOk)
+            visualizzaMsg(My.Resources.ReadOk)
             Return True
         Catch ex As Exception
             rcvModbusError(ex)
@@ -594,21 +574,18 @@ Partial Public Class Procedura_guidata
         If mCom.Serial_isOpen Then
             mCom.Serial_Close()
         End If
-        visualizzaMsgErrore(My.Resources.Resources.ReadErr, ex)
+        visualizzaMsgErrore(My.Resources.ReadErr, ex)
     End Sub
 
     Private Sub btnSendStrum_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSendStrum.Click
-        Dim rb As Boolean
-
         ' In offline mode the instrument is searched for first. If it is not found, the wizard
         ' returns to state 1 with parity and baud reset to their first entries, runs Timer2_action
         ' once straight away, starts Timer2, and sends nothing.
         If offline Then
-            rb = ricercaOffline()
-            If Not rb Then
+            If Not ricercaOffline() Then
                 ' il Timer3 va in stato 1 e va avanti alla ricerca dello strumento
                 stato = 1
-                txtStato.Text = My.Resources.Resources.StNonConnesso
+                txtStato.Text = My.Resources.StNonConnesso
                 nuovaTab()
                 btnIndietro.Enabled = False
                 btnAvanti.Enabled = True

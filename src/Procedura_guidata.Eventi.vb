@@ -97,10 +97,8 @@ Partial Public Class Procedura_guidata
             If mCom.Serial_isOpen Then
                 mCom.Serial_Close()
             End If
-            Dim vals() As Integer = New Integer() {}
             pBarReading.Value = 0
-            vals = New Integer(5) {}
-            vals = mRtu.Read_Holding_Registers(18, 4)
+            Dim vals() As Integer = mRtu.Read_Holding_Registers(18, 4)
             ' Register 18 holds the output in hundredths, so 1234 is shown as "12.34".
             ' ButtonInviaModeTest writes the same register with the same ×100 scale.
             TextBoxOutput.Text = String.Format("{0:0.00}", vals(0) / 100)
@@ -240,7 +238,7 @@ Partial Public Class Procedura_guidata
         Try
             Dim updateUrl As String = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
             xml = New System.Xml.XmlTextReader(updateUrl)
-            xml.DtdProcessing = Xml.DtdProcessing.Ignore
+            xml.DtdProcessing = System.Xml.DtdProcessing.Ignore
             xml.MoveToContent()
             Dim currentName As String = ""
             If xml.NodeType = System.Xml.XmlNodeType.Element And xml.Name = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdateName, "") Then
@@ -479,20 +477,15 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Sub ButtonInviaModeTest_Click(sender As Object, e As EventArgs) Handles ButtonInviaModeTest.Click
         Timer4.Stop()
-        Dim vals() As Integer = New Integer() {}
-        Dim b() As Byte = New Byte() {}
-        vals = New Integer(1) {}
         ' This is a read-modify-write of register 10, so every bit except bit 10 (value 1024)
         ' keeps its current value. Bit 10 is set only for mode index 1.
-        vals = mRtu.Read_Holding_Registers(10, 1)
-        Dim temp As Integer = vals(0)
+        Dim vals() As Integer = mRtu.Read_Holding_Registers(10, 1)
         If ComboBoxPIDModeTest.SelectedIndex = 1 Then
-            vals(0) = (temp Or (1 << 10))
+            vals(0) = vals(0) Or (1 << 10)
         Else
-            vals(0) = (temp And Not (1 << 10))
+            vals(0) = vals(0) And Not (1 << 10)
         End If
         mRtu.Write_Single_Register(10, vals(0))
-        vals = New Integer(1) {}
         vals(0) = NumericUpDownManualOutputTest.Value * 100
         mRtu.Write_Single_Register(18, vals(0))
         Timer4.Start()
@@ -500,9 +493,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Timer4.Stop()
-        Dim vals() As Integer = New Integer() {}
-        Dim b() As Byte = New Byte() {}
-        vals = New Integer(4) {}
+        Dim vals(4) As Integer
         ' Registers 11 to 14 are written in one request, each scaled to its register unit.
         ' Setpoint is ×100 (25.5 becomes 2550), gain ×10 (1.5 becomes 15), integral time unscaled
         ' and derivative time ×10.

@@ -1,6 +1,5 @@
 Option Explicit On
 
-Imports System.wINDOWS.Forms
 Imports System.IO.Ports
 Partial Public Class Procedura_guidata
     Inherits System.Windows.Forms.Form
@@ -243,9 +242,7 @@ Partial Public Class Procedura_guidata
     ''' answers, which checkConnected leaves open. It returns True when a port answers.
     ''' </summary>
     Private Function ricercaOffline() As Boolean
-        Dim ports As String() = New String() {}
-
-        ports = mCom.Get_Serial()
+        Dim ports As String() = mCom.Get_Serial()
 
         ' This uses the same descending port order as the automatic search.
         Array.Sort(ports)
@@ -360,11 +357,10 @@ Partial Public Class Procedura_guidata
             mRtu.Timeout = 300
 
             mRtu.Address = addr
-            Dim reply(-1) As Integer
-            reply = mRtu.Read_Holding_Registers(0, 1)
+            Dim reply() As Integer = mRtu.Read_Holding_Registers(0, 1)
             If reply.Length = 1 Then
                 ' This is the register's high byte, for example &H0412 \ 256 = 4.
-                If CInt(reply(0) \ 256) = 4 Then
+                If reply(0) \ 256 = 4 Then
                     Return True
                 End If
 
@@ -379,7 +375,7 @@ Partial Public Class Procedura_guidata
 
     ''' <summary>
     ''' A slower probe (3 tries, timeout 800) that also stores the low byte in fw. A reply of any
-    ''' length other than 1 closes the port and returns the default False.
+    ''' length other than 1 closes the port and returns False.
     ''' </summary>
     Private Function check_fw_rel(ByVal com As String, ByVal baud As Integer, _
                                        ByVal p As Integer, ByVal addr As Integer) As Boolean
@@ -403,8 +399,7 @@ Partial Public Class Procedura_guidata
             mRtu.Timeout = 800
 
             mRtu.Address = addr
-            Dim reply(-1) As Integer
-            reply = mRtu.Read_Holding_Registers(0, 1)
+            Dim reply() As Integer = mRtu.Read_Holding_Registers(0, 1)
             If reply.Length = 1 Then
                 ' fw is set before the type check, so it changes even when the device is rejected.
                 ' For example, &H0412 gives fw = &H12 = 18 and type 4.
@@ -422,6 +417,7 @@ Partial Public Class Procedura_guidata
                 Return True
             End If
             mCom.Serial_Close()
+            Return False
         Catch ex As Exception
             If mCom.Serial_isOpen Then mCom.Serial_Close()
             Return False
